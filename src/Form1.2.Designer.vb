@@ -275,6 +275,7 @@ Partial Class Form1
         Me.XtraTabPage2.Controls.Add(Me.PictureBox9)
         Me.XtraTabPage2.Image = CType(resources.GetObject("XtraTabPage2.Image"), System.Drawing.Image)
         Me.XtraTabPage2.Name = "XtraTabPage2"
+        Me.XtraTabPage2.Text = "Deska upomínek"
         Me.XtraTabPage2.Size = New System.Drawing.Size(806, 647)
         Me.panVytvořUpomínku.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

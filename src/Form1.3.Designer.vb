@@ -46,6 +46,7 @@ Partial Class Form1
         Me.TabSettings.Controls.Add(Me.PictureBox6)
         Me.TabSettings.Image = CType(resources.GetObject("TabSettings.Image"), System.Drawing.Image)
         Me.TabSettings.Name = "TabSettings"
+        Me.TabSettings.Text = "Nastavení"
         Me.TabSettings.Size = New System.Drawing.Size(806, 647)
         '
         'KryptonGroup3
@@ -396,6 +397,7 @@ Partial Class Form1
         Me.TabAbout.Controls.Add(Me.PictureBox5)
         Me.TabAbout.Image = CType(resources.GetObject("TabAbout.Image"), System.Drawing.Image)
         Me.TabAbout.Name = "TabAbout"
+        Me.TabAbout.Text = "O programu"
         Me.TabAbout.Size = New System.Drawing.Size(806, 647)
         '
         'KryptonGroup5
@@ -750,6 +752,7 @@ Partial Class Form1
         Me.XtraTabPage3.Controls.Add(Me.kal1_1)
         Me.XtraTabPage3.Controls.Add(Me.KryptonLabel113)
         Me.XtraTabPage3.Name = "XtraTabPage3"
+        Me.XtraTabPage3.Text = "Kalendář"
         Me.XtraTabPage3.PageVisible = False
     End Sub
 

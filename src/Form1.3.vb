@@ -466,6 +466,7 @@ Partial Public Class Form1
         Me.XtraTabPage1.Controls.Add(Me.PictureBox7)
         Me.XtraTabPage1.Image = CType(resourceManager.GetObject("XtraTabPage1.Image"), System.Drawing.Image)
         Me.XtraTabPage1.Name = "XtraTabPage1"
+        Me.XtraTabPage1.Text = "Manažer upomínek"
         Me.XtraTabPage1.Size = New System.Drawing.Size(806, 647)
         '
         'KryptonGroup18

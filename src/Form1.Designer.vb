@@ -661,6 +661,7 @@ Partial Class Form1
         Me.TabHome.Controls.Add(Me.KryptonLabel1)
         Me.TabHome.Image = CType(resources.GetObject("TabHome.Image"), System.Drawing.Image)
         Me.TabHome.Name = "TabHome"
+        Me.TabHome.Text = "Stav"
         Me.TabHome.Size = New System.Drawing.Size(806, 647)
         Me.TabHome.TooltipIconType = DevExpress.Utils.ToolTipIconType.None
         '
