@@ -29,8 +29,9 @@ Public NotInheritable Class RunningApp
         End Get
     End Property
 
-    ''' <summary>Starts the program and, unless told not to, waits out the not-activated delay.</summary>
+    ''' <summary>Starts the program and waits until it is shown and, unless told not to, out the not-activated delay.</summary>
     Public Sub New(Optional waitUntilEnabled As Boolean = True)
+        Dim earlier = Application.OpenForms.Cast(Of Form)().ToList()
         thread = New Thread(Sub()
                                 Try
                                     Call New Gold_RemindBoard.My.MyApplication().Run(New String() {})
@@ -42,9 +43,9 @@ Public NotInheritable Class RunningApp
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
-        Form = WaitFor(Function() Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.Visible), 30)
-        Ui(Sub()
-           End Sub)
+        Form = WaitFor(Function() Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.Visible AndAlso Not earlier.Contains(f)), 30)
+        ' Not activated, the window is disabled once it is shown, until the delay has run.
+        WaitFor(Function() Ui(Function() Not Form.Enabled), 30)
         If waitUntilEnabled Then WaitFor(Function() Ui(Function() Form.Enabled), 60)
     End Sub
 
@@ -78,13 +79,17 @@ Public NotInheritable Class RunningApp
 
     ''' <summary>Waits for a message box, answers it with the button of that text and returns its message.</summary>
     Public Function Answer(buttonText As String) As String
-        Dim box = WaitFor(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot Form AndAlso f.Modal), 20)
-        Return DirectCast(box.Invoke(New Func(Of String)(
+        Dim box = WaitFor(Function() Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot Form AndAlso f.Visible)), 20)
+        ' Answered only once the box waits in its own message loop, which begins a little after it shows.
+        Thread.Sleep(500)
+        Dim message = DirectCast(box.Invoke(New Func(Of String)(
             Function()
                 Dim controls = box.Controls.Cast(Of Control)().SelectMany(Function(c) Flatten(c)).ToList()
                 controls.OfType(Of Button)().First(Function(b) b.Text = buttonText).PerformClick()
                 Return controls.OfType(Of Label)().First().Text
             End Function)), String)
+        WaitFor(Function() Ui(Function() Not Application.OpenForms.Cast(Of Form)().Contains(box)), 20)
+        Return message
     End Function
 
     ''' <summary>Waits for the next message box to close, answered "OK", and says what it said.</summary>
@@ -102,7 +107,10 @@ Public NotInheritable Class RunningApp
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ui(Sub() Form.Close())
+        Ui(Sub()
+               Form.Close()
+               Application.ExitThread()
+           End Sub)
         thread.Join(10000)
     End Sub
 End Class
