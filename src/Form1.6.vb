@@ -319,6 +319,7 @@ Partial Public Class Form1
         panSetZměny.StateCommon.Back.Color1 = PriorityColor(0)
         btnSetSave.Visible = False
         Me.Refresh()
+        zápsiJumplistu()
     End Sub
 
     Sub sestavení()

@@ -47,14 +47,14 @@ Public Class ReminderTests
             Assert.Equal("", app.Ui(Function() app.Form.tbEditName.Text))
 
             app.Click(app.Form.KryptonButton10)
-            Assert.Equal("Nezadali jste nadpis upomínky", app.AnswerOk())
+            Assert.Equal("Nezadali jste nadpis upomínky", RunningApp.AnswerOk())
 
             app.Ui(Sub()
                        app.Form.tbEditName.Text = "Nákup"
                        app.Form.tbEditLabel.Text = "chleba"
                    End Sub)
             app.Click(app.Form.KryptonButton10)
-            Assert.StartsWith("Upomínka s tímto názvem již existuje", app.AnswerOk())
+            Assert.StartsWith("Upomínka s tímto názvem již existuje", RunningApp.AnswerOk())
             Assert.Equal("mléko", data.ReadString("Nákup", "Label", ""))
         End Using
     End Sub
@@ -147,9 +147,9 @@ Public Class ReminderTests
         Using app As New RunningApp()
             ShowPage(app, 2)
             app.Click(app.Form.KryptonButton21)
-            Assert.Equal("Nelze uložit změny, protože nebyla zvolena upomínka k úpravě", app.AnswerOk())
+            Assert.Equal("Nelze uložit změny, protože nebyla zvolena upomínka k úpravě", RunningApp.AnswerOk())
             app.Click(app.Form.KryptonButton23)
-            Assert.Equal("Nejprve vyberte upomínku, kterou chcete smazat", app.AnswerOk())
+            Assert.Equal("Nejprve vyberte upomínku, kterou chcete smazat", RunningApp.AnswerOk())
         End Using
     End Sub
 
@@ -160,10 +160,10 @@ Public Class ReminderTests
             ShowPage(app, 1)
             Dim f = app.Form
             app.Click(f.KryptonButton5)
-            Assert.Equal("Chcete opravdu vybranou upomínku odstranit?", app.Answer("Ne"))
+            Assert.Equal("Chcete opravdu vybranou upomínku odstranit?", RunningApp.Answer("Ne"))
             Assert.Equal(3, data.GetSectionNames().Count)
             app.Click(f.KryptonButton5)
-            app.Answer("Ano")
+            RunningApp.Answer("Ano")
             app.Settle()
             Assert.Equal({"b", "c"}, data.GetSectionNames())
             Assert.Equal("b", app.Ui(Function() f.KryptonLabel36.Text))
@@ -173,7 +173,7 @@ Public Class ReminderTests
             app.Ui(Sub() f.lbReminder.SelectedItem = "c")
             Assert.Equal("c", app.Ui(Function() CStr(f.lbReminder.SelectedItem)))
             app.Click(f.KryptonButton23)
-            Assert.Equal("Chcete opravdu vybranou upomínku odstranit?", app.Answer("Ano"))
+            Assert.Equal("Chcete opravdu vybranou upomínku odstranit?", RunningApp.Answer("Ano"))
             app.Settle()
             Assert.Equal({"b"}, data.GetSectionNames())
             Assert.Equal({"b"}, app.Ui(Function() f.lbReminder.Items.Cast(Of Object).Select(Function(i) CStr(i)).ToArray()))
@@ -191,7 +191,7 @@ Public Class ReminderTests
             ShowPage(app, 0)
             Assert.Equal({"1", "1", "2"}, app.Ui(Function() {f.KryptonLabel100.Text, f.KryptonLabel101.Text, f.KryptonLabel102.Text}))
             app.Raise(f.KryptonLinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
-            Assert.StartsWith("První číslo znamená počet upomínek se starším datem.", app.AnswerOk())
+            Assert.StartsWith("První číslo znamená počet upomínek se starším datem.", RunningApp.AnswerOk())
         End Using
     End Sub
 End Class

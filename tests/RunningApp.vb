@@ -12,15 +12,29 @@ Public NotInheritable Class RunningApp
     Implements IDisposable
 
     Public Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+    ''' <summary>The port on this machine through which the program's downloads go, as through http_proxy.</summary>
+    Public Shared ReadOnly ProxyPort As Integer = FreePort()
     Public ReadOnly Form As Form1
     Private ReadOnly thread As Thread
+    ''' <summary>A control of the UI thread through which the test hands it work.</summary>
+    Private uiThreadControl As Control
+
+    Shared Sub New()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & ProxyPort)
+    End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = DirectCast(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
 
     ''' <summary>Removes set.ini, the reminders and the downloaded files of an earlier run.</summary>
     Public Shared Sub Reset()
-        For Each name In {"set.ini", "dwn.txt", "temp.txt"}
+        For Each name In {"set.ini", "dwn.txt", "temp.txt", DataIni}
             IO.File.Delete(IO.Path.Combine(Folder, name))
         Next
-        IO.File.Delete(DataIni)
     End Sub
 
     Public Shared ReadOnly Property DataIni As String
@@ -29,20 +43,22 @@ Public NotInheritable Class RunningApp
         End Get
     End Property
 
-    ''' <summary>Starts the program and waits until it is shown and, unless told not to, out the not-activated delay.</summary>
-    Public Sub New(Optional waitUntilEnabled As Boolean = True)
+    ''' <summary>
+    ''' Starts the program and waits until it is shown and, unless told not to, out the not-activated
+    ''' delay. A message box that comes while it loads is answered and its text put in loadMessage.
+    ''' </summary>
+    Public Sub New(Optional waitUntilEnabled As Boolean = True, Optional loadMessage As String() = Nothing)
         Dim earlier = Application.OpenForms.Cast(Of Form)().ToList()
         thread = New Thread(Sub()
-                                Try
-                                    Call New Gold_RemindBoard.My.MyApplication().Run(New String() {})
-                                Catch ex As Exception
-                                    Console.Error.WriteLine(ex)
-                                    IO.File.WriteAllText("/tmp/apperr.txt", ex.ToString())
-                                End Try
+                                Dim marshal As New Control()
+                                marshal.CreateControl()
+                                uiThreadControl = marshal
+                                Call New Gold_RemindBoard.My.MyApplication().Run(New String() {})
                             End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
+        If loadMessage IsNot Nothing Then loadMessage(0) = AnswerOk()
         Form = WaitFor(Function() Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.Visible AndAlso Not earlier.Contains(f)), 30)
         ' Not activated, the window is disabled once it is shown, until the delay has run.
         WaitFor(Function() Ui(Function() Not Form.Enabled), 30)
@@ -59,27 +75,30 @@ Public NotInheritable Class RunningApp
         Loop
     End Function
 
+    ''' <summary>Runs on the program's UI thread and waits for the result.</summary>
     Public Function Ui(Of T)(f As Func(Of T)) As T
-        Return DirectCast(Form.Invoke(f), T)
+        Dim result As T
+        uiThreadControl.Invoke(New Action(Sub() result = f()))
+        Return result
     End Function
 
     Public Sub Ui(a As Action)
-        Form.Invoke(a)
+        uiThreadControl.Invoke(a)
     End Sub
 
     ''' <summary>Clicks a button without waiting, as a click may open a message box.</summary>
     Public Sub Click(button As Button)
-        Form.BeginInvoke(New Action(Sub() button.PerformClick()))
+        uiThreadControl.BeginInvoke(New Action(Sub() button.PerformClick()))
     End Sub
 
-    ''' <summary>Raises one of a control's own events through its protected On... method.</summary>
+    ''' <summary>Raises one of a control's own events through its On... method.</summary>
     Public Sub Raise(target As Object, method As String, args As EventArgs)
-        Form.BeginInvoke(New Action(Sub() target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {args})))
+        uiThreadControl.BeginInvoke(New Action(Sub() target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {args})))
     End Sub
 
     ''' <summary>Waits for a message box, answers it with the button of that text and returns its message.</summary>
-    Public Function Answer(buttonText As String) As String
-        Dim box = WaitFor(Function() Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot Form AndAlso f.Visible)), 20)
+    Public Shared Function Answer(buttonText As String) As String
+        Dim box = WaitFor(Function() OpenBox(), 20)
         ' Answered only once the box waits in its own message loop, which begins a little after it shows.
         Thread.Sleep(500)
         Dim message = DirectCast(box.Invoke(New Func(Of String)(
@@ -88,13 +107,21 @@ Public NotInheritable Class RunningApp
                 controls.OfType(Of Button)().First(Function(b) b.Text = buttonText).PerformClick()
                 Return controls.OfType(Of Label)().First().Text
             End Function)), String)
-        WaitFor(Function() Ui(Function() Not Application.OpenForms.Cast(Of Form)().Contains(box)), 20)
+        WaitFor(Function() OpenBox() IsNot box, 20)
         Return message
     End Function
 
-    ''' <summary>Waits for the next message box to close, answered "OK", and says what it said.</summary>
-    Public Function AnswerOk() As String
+    Public Shared Function AnswerOk() As String
         Return Answer("OK")
+    End Function
+
+    ''' <summary>The message box on the screen, if any.</summary>
+    Public Shared Function OpenBox() As Form
+        Try
+            Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not TypeOf f Is Form1 AndAlso f.Visible)
+        Catch ex As InvalidOperationException
+            Return Nothing ' the list changed while it was read
+        End Try
     End Function
 
     Private Shared Function Flatten(c As Control) As IEnumerable(Of Control)
@@ -106,11 +133,13 @@ Public NotInheritable Class RunningApp
         Ui(Sub() Application.DoEvents())
     End Sub
 
+    ''' <summary>Closes the window as its user would; a window still disabled takes no close, so its thread is ended.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ui(Sub()
-               Form.Close()
-               Application.ExitThread()
-           End Sub)
+        If Ui(Function() Form.Enabled) Then
+            Ui(Sub() Form.Close())
+            WaitFor(Function() Form.IsDisposed OrElse Not thread.IsAlive, 20)
+        End If
+        If Not thread.Join(2000) Then uiThreadControl.BeginInvoke(New Action(AddressOf Application.ExitThread))
         thread.Join(10000)
     End Sub
 End Class
