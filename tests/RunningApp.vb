@@ -108,6 +108,8 @@ Public NotInheritable Class RunningApp
                 Return controls.OfType(Of Label)().First().Text
             End Function)), String)
         WaitFor(Function() OpenBox() IsNot box, 20)
+        ' The program's window takes input again only a little after the box has gone.
+        Thread.Sleep(1000)
         Return message
     End Function
 
