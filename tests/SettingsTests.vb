@@ -19,6 +19,7 @@ Public Class SettingsTests
             Assert.True(app.Ui(Function() f.btnSetSave.Visible))
             app.Ui(Sub()
                        f.numOpacity.Value = 80
+                       f.chbInTask.Checked = False
                        f.chbHideToSysTray.Checked = True
                        f.KryptonComboBox3.SelectedIndex = 3
                        f.KryptonTrackBar1.Value = 50
@@ -31,13 +32,14 @@ Public Class SettingsTests
             Assert.False(app.Ui(Function() f.btnSetSave.Visible))
         End Using
         Dim ini As New IniReader(SettingsIni)
-        Assert.Equal({"80", "True", "True", "True", "3"}, {"Opac", "OnTop", "OnTask", "HideToSysTray", "StartTab"}.Select(Function(k) ini.ReadString("General", k, "")))
+        Assert.Equal({"80", "True", "False", "True", "3"}, {"Opac", "OnTop", "OnTask", "HideToSysTray", "StartTab"}.Select(Function(k) ini.ReadString("General", k, "")))
         Assert.Equal({"50", "True", "True"}, {"Opac", "OnTop", "OnTask"}.Select(Function(k) ini.ReadString("GeneralGG", k, "")))
 
         Using app As New RunningApp(waitUntilEnabled:=False)
             Dim f = app.Form
             Assert.Equal(0.8, app.Ui(Function() f.Opacity), 2)
             Assert.True(app.Ui(Function() f.TopMost))
+            Assert.False(app.Ui(Function() f.ShowInTaskbar))
             Assert.Equal(3, app.Ui(Function() f.XtraTabControl2.SelectedTabPageIndex))
             Assert.Equal(50, app.Ui(Function() f.KryptonTrackBar1.Value))
         End Using

@@ -159,8 +159,15 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonForm
         Inherits Form
+        Private loaded As Boolean
         Public ReadOnly Property StateInactive As New PaletteState(Sub()
                                                                    End Sub)
+        ' Load comes once, also where Mono makes the window anew (as for ShowInTaskbar).
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If loaded Then Return
+            loaded = True
+            MyBase.OnLoad(e)
+        End Sub
     End Class
 
     Public Class KryptonPanel
