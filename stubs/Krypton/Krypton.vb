@@ -82,35 +82,12 @@ Namespace ComponentFactory.Krypton.Toolkit
         Large
     End Enum
 
-    ''' <summary>Background values; a change is handed to the owner to repaint.</summary>
-    Public Class PaletteBack
-        Private ReadOnly changed As Action
-        Private _color1 As Color
-        Public Sub New(changed As Action)
-            Me.changed = changed
-        End Sub
-        Public Property Color1 As Color
-            Get
-                Return _color1
-            End Get
-            Set(value As Color)
-                _color1 = value
-                changed()
-            End Set
-        End Property
-        Public Property Color2 As Color
-        Public Property ColorStyle As PaletteColorStyle
-        Public Property Image As Image
-        Public Property ImageAlign As PaletteRectangleAlign
-        Public Property ImageStyle As PaletteImageStyle
-    End Class
-
-    ''' <summary>Border values; Color1 and Color2 are painted as a gradient around the control.</summary>
-    Public Class PaletteBorder
+    ''' <summary>Two colours; a change is handed to the owner to repaint.</summary>
+    Public MustInherit Class PaletteColors
         Private ReadOnly changed As Action
         Private _color1 As Color
         Private _color2 As Color
-        Public Sub New(changed As Action)
+        Protected Sub New(changed As Action)
             Me.changed = changed
         End Sub
         Public Property Color1 As Color
@@ -131,6 +108,26 @@ Namespace ComponentFactory.Krypton.Toolkit
                 changed()
             End Set
         End Property
+    End Class
+
+    ''' <summary>Background values: Color1 is the background.</summary>
+    Public Class PaletteBack
+        Inherits PaletteColors
+        Public Sub New(changed As Action)
+            MyBase.New(changed)
+        End Sub
+        Public Property ColorStyle As PaletteColorStyle
+        Public Property Image As Image
+        Public Property ImageAlign As PaletteRectangleAlign
+        Public Property ImageStyle As PaletteImageStyle
+    End Class
+
+    ''' <summary>Border values; Color1 and Color2 are painted as a gradient around the control.</summary>
+    Public Class PaletteBorder
+        Inherits PaletteColors
+        Public Sub New(changed As Action)
+            MyBase.New(changed)
+        End Sub
         Public Property DrawBorders As PaletteDrawBorders
         Public Property Rounding As Integer
     End Class
@@ -246,11 +243,7 @@ Namespace ComponentFactory.Krypton.Toolkit
                 owner.Invalidate()
             End Set
         End Property
-        Public Property Image As Image
-            Get
-                Dim b = TryCast(owner, ButtonBase)
-                Return If(b Is Nothing, Nothing, b.Image)
-            End Get
+        Public WriteOnly Property Image As Image
             Set(value As Image)
                 DirectCast(owner, ButtonBase).Image = value
             End Set
