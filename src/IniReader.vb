@@ -71,7 +71,11 @@ Namespace workIni
                 Dim i As Integer = FindKey(lines, start, key)
                 If i >= 0 Then lines(i) = line Else lines.Insert(SectionEnd(lines, start), line)
             End If
-            File.WriteAllLines(path, lines)
+            ' A write that the file system refuses leaves the file as it is.
+            Try
+                File.WriteAllLines(path, lines)
+            Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            End Try
         End Sub
 
         Public Function GetSectionNames() As List(Of String)

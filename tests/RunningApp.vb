@@ -45,9 +45,10 @@ Public NotInheritable Class RunningApp
 
     ''' <summary>
     ''' Starts the program and waits until it is shown and, unless told not to, out the not-activated
-    ''' delay. A message box that comes while it loads is answered and its text put in loadMessage.
+    ''' delay. A message box that comes while it loads is answered with the button loadAnswer and its
+    ''' text put in loadMessage.
     ''' </summary>
-    Public Sub New(Optional waitUntilEnabled As Boolean = True, Optional loadMessage As String() = Nothing)
+    Public Sub New(Optional waitUntilEnabled As Boolean = True, Optional loadMessage As String() = Nothing, Optional loadAnswer As String = "OK")
         Dim earlier = Application.OpenForms.Cast(Of Form)().ToList()
         thread = New Thread(Sub()
                                 Dim marshal As New Control()
@@ -58,7 +59,7 @@ Public NotInheritable Class RunningApp
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
-        If loadMessage IsNot Nothing Then loadMessage(0) = AnswerOk()
+        If loadMessage IsNot Nothing Then loadMessage(0) = Answer(loadAnswer)
         Form = WaitFor(Function() Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.Visible AndAlso Not earlier.Contains(f)), 30)
         ' Not activated, the window is disabled once it is shown, until the delay has run.
         WaitFor(Function() Ui(Function() Not Form.Enabled), 30)

@@ -21,4 +21,28 @@ Public Class StartTests
             Assert.Equal(firstStart, app.Ui(Function() app.Form.lblStatLastStart.Text))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AFolderThatCannotBeWrittenShowsTheErrorAndDisablesTheReminderPages()
+        RunningApp.Reset()
+        ' A folder in place of set.ini refuses the writes of the start; a file named like the
+        ' folder that the start creates makes its test of the program's folder fail.
+        Dim settings = IO.Path.Combine(RunningApp.Folder, "set.ini")
+        Dim monthFile = IO.Path.Combine(RunningApp.Folder, CStr(Now.Month))
+        IO.Directory.CreateDirectory(settings)
+        IO.File.WriteAllText(monthFile, "")
+        Try
+            Dim message(0) As String
+            Using app As New RunningApp(waitUntilEnabled:=False, loadMessage:=message, loadAnswer:="Ne")
+                Assert.StartsWith("Chyba 53/001- Přístup odepřen", message(0))
+                Dim f = app.Form
+                Assert.Equal({True, False, False, False}, app.Ui(Function() f.XtraTabControl2.TabPages.Take(4).Select(Function(p) p.PageEnabled).ToArray()))
+                app.Ui(Sub() f.XtraTabControl2.SelectedIndex = 1) ' as a click on its header
+                Assert.Equal(0, app.Ui(Function() f.XtraTabControl2.SelectedTabPageIndex))
+            End Using
+        Finally
+            IO.Directory.Delete(settings)
+            IO.File.Delete(monthFile)
+        End Try
+    End Sub
 End Class
