@@ -49,18 +49,23 @@ Public NotInheritable Class RunningApp
     ''' text put in loadMessage.
     ''' </summary>
     Public Sub New(Optional waitUntilEnabled As Boolean = True, Optional loadMessage As String() = Nothing, Optional loadAnswer As String = "OK")
-        Dim earlier = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim program As Gold_RemindBoard.My.MyApplication = Nothing
         thread = New Thread(Sub()
                                 Dim marshal As New Control()
                                 marshal.CreateControl()
                                 uiThreadControl = marshal
-                                Call New Gold_RemindBoard.My.MyApplication().Run(New String() {})
+                                program = New Gold_RemindBoard.My.MyApplication()
+                                program.Run(New String() {})
                             End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
         If loadMessage IsNot Nothing Then loadMessage(0) = Answer(loadAnswer)
-        Form = WaitFor(Function() Application.OpenForms.OfType(Of Form1)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso f.Visible AndAlso Not earlier.Contains(f)), 30)
+        ' Found through the program's own context: Mono keeps a window that it has made anew out of OpenForms.
+        Form = WaitFor(Function()
+                           Dim main = TryCast(program?.ApplicationContext?.MainForm, Form1)
+                           Return If(main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible, main, Nothing)
+                       End Function, 30)
         ' Not activated, the window is disabled once it is shown, until the delay has run.
         WaitFor(Function() Ui(Function() Not Form.Enabled), 30)
         If waitUntilEnabled Then WaitFor(Function() Ui(Function() Form.Enabled), 60)

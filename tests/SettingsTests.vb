@@ -10,10 +10,16 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingsAreMarkedUnsavedSavedToSetIniAndAppliedAtTheNextStart()
         RunningApp.Reset()
+        Dim place As Point
         Using app As New RunningApp()
             Dim f = app.Form
             app.Ui(Sub() f.XtraTabControl2.SelectedTabPageIndex = 3)
             Assert.Equal("Stav nastavení: Žádné změny", app.Ui(Function() f.KryptonLabel24.Text))
+            ' A click on the "always on top" check boxes reaches them: nothing of their group lies over them.
+            For Each box In {f.chbOnTop, f.KryptonCheckBox1}
+                Assert.Same(box, app.Ui(Function() box.Parent.GetChildAtPoint(box.Location + New Size(box.Width \ 2, box.Height \ 2))))
+            Next
+            place = app.Ui(Function() f.Location)
             app.Ui(Sub() f.chbOnTop.Checked = True)
             Assert.Equal(Unsaved, app.Ui(Function() f.KryptonLabel24.Text))
             Assert.True(app.Ui(Function() f.btnSetSave.Visible))
@@ -26,6 +32,7 @@ Public Class SettingsTests
                        f.KryptonCheckBox1.Checked = True
                        f.KryptonCheckBox3.Checked = True
                    End Sub)
+            Assert.Equal(place, app.Ui(Function() f.Location))
             app.Click(f.btnSetSave)
             app.Settle()
             Assert.Equal("Stav nastavení: Změny uloženy", app.Ui(Function() f.KryptonLabel24.Text))
@@ -40,6 +47,7 @@ Public Class SettingsTests
             Assert.Equal(0.8, app.Ui(Function() f.Opacity), 2)
             Assert.True(app.Ui(Function() f.TopMost))
             Assert.False(app.Ui(Function() f.ShowInTaskbar))
+            Assert.Equal(place, app.Ui(Function() f.Location))
             Assert.Equal(3, app.Ui(Function() f.XtraTabControl2.SelectedTabPageIndex))
             Assert.Equal(50, app.Ui(Function() f.KryptonTrackBar1.Value))
         End Using

@@ -159,11 +159,40 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private loaded As Boolean
         Public ReadOnly Property StateInactive As New PaletteState(Sub()
                                                                    End Sub)
+        Private shown As Boolean
+        Private taskbarWhenShown As Boolean?
         ' Load comes once, also where Mono makes the window anew (as for ShowInTaskbar).
         Protected Overrides Sub OnLoad(e As EventArgs)
             If loaded Then Return
             loaded = True
             MyBase.OnLoad(e)
+        End Sub
+
+        ''' <summary>
+        ''' Mono makes the window anew for a change of ShowInTaskbar; one made before the window is
+        ''' shown leaves the first one on the screen, so such a change waits until it is shown.
+        ''' Either way the window keeps its place.
+        ''' </summary>
+        Public Shadows Property ShowInTaskbar As Boolean
+            Get
+                Return If(taskbarWhenShown, MyBase.ShowInTaskbar)
+            End Get
+            Set(value As Boolean)
+                If shown Then SetShowInTaskbar(value) Else taskbarWhenShown = value
+            End Set
+        End Property
+
+        Private Sub SetShowInTaskbar(value As Boolean)
+            Dim place = Location
+            MyBase.ShowInTaskbar = value
+            Location = place
+        End Sub
+
+        Protected Overrides Sub OnShown(e As EventArgs)
+            shown = True
+            If taskbarWhenShown.HasValue Then SetShowInTaskbar(taskbarWhenShown.Value)
+            taskbarWhenShown = Nothing
+            MyBase.OnShown(e)
         End Sub
     End Class
 
@@ -325,6 +354,10 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonTrackBar
         Inherits TrackBar
+        ' Keeps the size that the designer gives it, where TrackBar takes a height of its own.
+        Public Sub New()
+            AutoSize = False
+        End Sub
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
         Public Property PaletteMode As PaletteMode
