@@ -32,6 +32,7 @@ Partial Public Class Form1
                 Try
                     day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
                 Catch ex7 As Exception
+                    day = Nothing
                 End Try
                 If day.Month < 10 Then
                     dt(0) = "0" & day.Month
@@ -43,11 +44,11 @@ Partial Public Class Form1
                 Else
                     dt(1) = day.Day
                 End If
-                ' The date is written as year, two-digit month and two-digit day, then a hyphen
-                ' and the section name. For example, month 3 and day 5 become 03 and 05, so text
+                ' The date is written as four-digit year, two-digit month and two-digit day, then a
+                ' hyphen and the section name. For example, month 3 and day 5 become 03 and 05, so text
                 ' order follows date order. ReminderBoardCreator cuts the first 9 characters to
                 ' get the name back.
-                TempListBox1.Items.Add(day.Year & dt(0) & dt(1) & "-" & iniRemind.GetSectionNames.Item(i))
+                TempListBox1.Items.Add(Format(day.Year, "0000") & dt(0) & dt(1) & "-" & iniRemind.GetSectionNames.Item(i))
             Next
             ReminderBoardCreator()
         ElseIf XtraTabControl2.SelectedTabPageIndex = 0 Then 'stránka Stav
@@ -68,6 +69,7 @@ Partial Public Class Form1
                 Try
                     day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
                 Catch ex7 As Exception
+                    day = Nothing
                 End Try
                 If day.Month < 10 Then
                     dt(0) = "0" & day.Month
@@ -332,8 +334,9 @@ Partial Public Class Form1
             Try
                 day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
             Catch ex As Exception
+                day = Nothing
             End Try
-            ' An unset date (Nothing) is left out of all three counts.
+            ' An unset or unreadable date (Nothing) is left out of all three counts.
             If day = Nothing Then
 
             ElseIf day < Today Then

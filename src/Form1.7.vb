@@ -189,6 +189,7 @@ Partial Public Class Form1
                 Refresh()
             End If
         Catch ex As Exception
+            FileClose(1)
             btnStáhnouNovouVerzi.Visible = False
             panAktual.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
             Refresh()
@@ -199,7 +200,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnStáhnouNovouVerzi_Click(sender As Object, e As EventArgs) Handles btnStáhnouNovouVerzi.Click
-        Dim wb As New WebBrowser() : wb.Url = New Uri("http://files.example/download/grb.exe")
+        Dim wb As New WebBrowser() : components.Add(wb) : wb.Url = New Uri("https://files.example/download/grb.exe")
 
     End Sub
 
@@ -332,7 +333,7 @@ Partial Public Class Form1
         MYjumplist.AddCustomCategories(tasksCategory)
 
         Dim Onlinecategory As New Microsoft.WindowsAPICodePack.Taskbar.JumpListCustomCategory("Online")
-        Onlinecategory.AddJumpListItems(New Microsoft.WindowsAPICodePack.Taskbar.JumpListLink("http:\\files.example", "Navštívit web programu"))
+        Onlinecategory.AddJumpListItems(New Microsoft.WindowsAPICodePack.Taskbar.JumpListLink("http://files.example", "Navštívit web programu"))
         MYjumplist.AddCustomCategories(Onlinecategory)
 
         MYjumplist.Refresh()

@@ -194,17 +194,16 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This assignment order matters. CDate throws on an empty or unparseable date, and the empty
-    ''' Catch then leaves Priority, State and Create showing the previously selected reminder's
-    ''' values.
+    ''' This assignment order matters. CDate throws on an empty or unparseable date, so it comes
+    ''' last, and the empty Catch then leaves only the date picker at its previous value.
     ''' </summary>
     Private Sub lbReminder_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbReminder.SelectedValueChanged
         Try
             KryptonTextBox1.Text = iniRemind.ReadString(lbReminder.SelectedItem.ToString, "Label", "")
-            KryptonDateTimePicker1.Value = CDate(iniRemind.ReadString(lbReminder.SelectedItem.ToString, "Date", ""))
             KryptonComboBox1.Text = iniRemind.ReadString(lbReminder.SelectedItem.ToString, "Priority", "")
             KryptonComboBox2.Text = iniRemind.ReadString(lbReminder.SelectedItem.ToString, "State", "")
             KryptonLabel7.Text = iniRemind.ReadString(lbReminder.SelectedItem.ToString, "Create", "")
+            KryptonDateTimePicker1.Value = CDate(iniRemind.ReadString(lbReminder.SelectedItem.ToString, "Date", ""))
         Catch ex As Exception
 
         End Try
@@ -312,9 +311,8 @@ Partial Public Class Form1
 
     Private Sub KryptonButton26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton26.Click
         Try
-            ' Removal parks the entry under "Run-" first. A missing "Run-" key makes this throw
-            ' before anything is deleted from "Run".
-            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True).SetValue("Gold! RemindBoard", My.Application.Info.DirectoryPath & "\Gold! RemindBoard GG.exe")
+            ' Removal parks the entry under "Run-" first, creating that key when it is missing.
+            My.Computer.Registry.LocalMachine.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run-").SetValue("Gold! RemindBoard", My.Application.Info.DirectoryPath & "\Gold! RemindBoard GG.exe")
             Try
                 My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue("Gold! RemindBoard")
             Catch ex As Exception
@@ -356,7 +354,7 @@ Partial Public Class Form1
         If KryptonComboBox4.Text = "Leden 2011" Then
 
             selectedMonth = "201101"
-            kal1_1.Visible = True
+            kal1_1.Visible = False
             kal1_2.Visible = False
             kal1_3.Visible = False
             kal1_4.Visible = False

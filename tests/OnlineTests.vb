@@ -125,6 +125,6 @@ Public Class OnlineTests
         Assert.Contains(lines, Function(l) l.StartsWith("Zálohování poznámek | "))
         Assert.Contains(lines, Function(l) l.StartsWith("Manažer poznámek | "))
         Assert.Contains("[Online]", lines)
-        Assert.Contains(lines, Function(l) l.StartsWith("Navštívit web programu | http:\\files.example"))
+        Assert.Contains(lines, Function(l) l.StartsWith("Navštívit web programu | http://files.example"))
     End Sub
 End Class

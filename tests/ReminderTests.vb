@@ -138,6 +138,16 @@ Public Class ReminderTests
 
             app.Ui(Sub() f.lbReminder.SelectedIndex = 0)
             Assert.Equal("popis a", app.Ui(Function() f.KryptonTextBox1.Text))
+
+            ' A reminder whose date can't be read still loads its own priority, state and creation.
+            data.Write("c", "Priority", "Nejvyšší")
+            data.Write("c", "State", "Hotovo")
+            data.Write("c", "Create", "jindy")
+            ShowPage(app, 0)
+            ShowPage(app, 2)
+            app.Ui(Sub() f.lbReminder.SelectedItem = "a")
+            app.Ui(Sub() f.lbReminder.SelectedItem = "c")
+            Assert.Equal({"Nejvyšší", "Hotovo", "jindy"}, app.Ui(Function() {f.KryptonComboBox1.Text, f.KryptonComboBox2.Text, f.KryptonLabel7.Text}))
         End Using
     End Sub
 
@@ -192,6 +202,21 @@ Public Class ReminderTests
             Assert.Equal({"1", "1", "2"}, app.Ui(Function() {f.KryptonLabel100.Text, f.KryptonLabel101.Text, f.KryptonLabel102.Text}))
             app.Raise(f.KryptonLinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
             Assert.StartsWith("První číslo znamená počet upomínek se starším datem.", RunningApp.AnswerOk())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CalendarStartsJanuary2011OnSaturday()
+        Store()
+        Using app As New RunningApp()
+            Dim f = app.Form
+            app.Ui(Sub()
+                       f.XtraTabControl2.TabPages(5).PageVisible = True
+                       f.XtraTabControl2.SelectedTabPageIndex = 5
+                       f.KryptonComboBox4.Text = "Leden 2011"
+                   End Sub)
+            Assert.Equal({False, True}, app.Ui(Function() {f.kal1_1.Visible, f.kal1_6.Visible}))
+            Assert.Equal("1.", app.Ui(Function() f.lblkal1_6.Text))
         End Using
     End Sub
 End Class

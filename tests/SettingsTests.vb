@@ -102,9 +102,6 @@ Public Class SettingsTests
             End Using
 
             app.Click(f.KryptonButton26)
-            Assert.Equal("Pokuste se program spustit jako správce a akci opakujte", RunningApp.AnswerOk())
-            Registry.LocalMachine.CreateSubKey(RunKey & "-").Dispose()
-            app.Click(f.KryptonButton26)
             Assert.Equal("Program odebrán", RunningApp.AnswerOk())
             Using key = Registry.LocalMachine.OpenSubKey(RunKey)
                 Assert.Null(key.GetValue("Gold! RemindBoard"))
