@@ -45,9 +45,9 @@ Partial Public Class Form1
                     dt(1) = day.Day
                 End If
                 ' The date is written as four-digit year, two-digit month and two-digit day, then a
-                ' hyphen and the section name. For example, month 3 and day 5 become 03 and 05, so text
-                ' order follows date order. ReminderBoardCreator cuts the first 9 characters to
-                ' get the name back.
+                ' hyphen and the section name. For example, month 3 and day 5 become 03 and 05, so
+                ' text order follows date order. ReminderBoardCreator cuts the first 9 characters
+                ' to get the name back.
                 TempListBox1.Items.Add(Format(day.Year, "0000") & dt(0) & dt(1) & "-" & iniRemind.GetSectionNames.Item(i))
             Next
             ReminderBoardCreator()
