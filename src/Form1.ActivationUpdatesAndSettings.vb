@@ -164,10 +164,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub timKontrolaAktualizace_Tick(sender As Object, e As EventArgs) Handles timKontrolaAktualizace.Tick
-        If actPokusůZkývá = 0 Then
+        If actPokusůZbývá = 0 Then
             timKontrolaAktualizace.Enabled = False
         Else
-            actPokusůZkývá = actPokusůZkývá - 1
+            actPokusůZbývá = actPokusůZbývá - 1
         End If
 
         Dim soubor As String
@@ -303,14 +303,14 @@ Partial Public Class Form1
 
         If My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item1Path", "")) And ini.ReadString("JumpList", "Item1Name", "") <> "" Then
 
-            Dim Linkimpo1 As New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Text)
-            Linkimpo1.Title = ini.ReadString("JumpList", "Item1Name", "")
-            Linkimpo1.Arguments = """" & ini.ReadString("JumpList", "Item1Path", "") & """"
+            Dim favouriteLink As New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Text)
+            favouriteLink.Title = ini.ReadString("JumpList", "Item1Name", "")
+            favouriteLink.Arguments = """" & ini.ReadString("JumpList", "Item1Path", "") & """"
 
 
-            Dim ukcat As New Microsoft.WindowsAPICodePack.Taskbar.JumpListCustomCategory("Nejoblíbenější poznámka")
-            ukcat.AddJumpListItems(Linkimpo1)
-            MYjumplist.AddCustomCategories(ukcat)
+            Dim favouriteCategory As New Microsoft.WindowsAPICodePack.Taskbar.JumpListCustomCategory("Nejoblíbenější poznámka")
+            favouriteCategory.AddJumpListItems(favouriteLink)
+            MYjumplist.AddCustomCategories(favouriteCategory)
 
         End If
 
@@ -339,7 +339,7 @@ Partial Public Class Form1
         MYjumplist.Refresh()
     End Sub
 
-    Public Sub zápsiJumplistu()
+    Public Sub zápisJumplistu()
         Try
             MYjumplist = JumpList.CreateJumpList()
             MYjumplist.ClearAllUserTasks()

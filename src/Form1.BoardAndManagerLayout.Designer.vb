@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
-        Dim resourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.KryptonGroup14.Panel.Controls.Add(Me.KryptonButton11)
         Me.KryptonGroup14.Panel.Controls.Add(Me.KryptonButton12)
         Me.KryptonGroup14.Panel.Controls.Add(Me.KryptonLabel62)
@@ -35,7 +35,7 @@ Partial Public Class Form1
         Me.KryptonButton11.TabIndex = 23
         Me.KryptonButton11.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton11, "Odstranit upomínku")
-        Me.KryptonButton11.Values.Image = CType(resourceManager.GetObject("KryptonButton11.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton11.Values.Image = CType(resources.GetObject("KryptonButton11.Values.Image"), System.Drawing.Image)
         Me.KryptonButton11.Values.Text = ""
         '
         'KryptonButton12
@@ -46,7 +46,7 @@ Partial Public Class Form1
         Me.KryptonButton12.TabIndex = 2
         Me.KryptonButton12.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton12, "Upravit upomínku")
-        Me.KryptonButton12.Values.Image = CType(resourceManager.GetObject("KryptonButton12.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton12.Values.Image = CType(resources.GetObject("KryptonButton12.Values.Image"), System.Drawing.Image)
         Me.KryptonButton12.Values.Text = ""
         '
         'KryptonLabel62
@@ -152,7 +152,7 @@ Partial Public Class Form1
         Me.KryptonButton8.TabIndex = 23
         Me.KryptonButton8.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton8, "Odstranit upomínku")
-        Me.KryptonButton8.Values.Image = CType(resourceManager.GetObject("KryptonButton8.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton8.Values.Image = CType(resources.GetObject("KryptonButton8.Values.Image"), System.Drawing.Image)
         Me.KryptonButton8.Values.Text = ""
         '
         'KryptonButton9
@@ -163,7 +163,7 @@ Partial Public Class Form1
         Me.KryptonButton9.TabIndex = 2
         Me.KryptonButton9.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton9, "Upravit upomínku")
-        Me.KryptonButton9.Values.Image = CType(resourceManager.GetObject("KryptonButton9.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton9.Values.Image = CType(resources.GetObject("KryptonButton9.Values.Image"), System.Drawing.Image)
         Me.KryptonButton9.Values.Text = ""
         '
         'KryptonLabel50
@@ -259,7 +259,7 @@ Partial Public Class Form1
         Me.KryptonButton6.TabIndex = 23
         Me.KryptonButton6.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton6, "Odstranit upomínku")
-        Me.KryptonButton6.Values.Image = CType(resourceManager.GetObject("KryptonButton6.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton6.Values.Image = CType(resources.GetObject("KryptonButton6.Values.Image"), System.Drawing.Image)
         Me.KryptonButton6.Values.Text = ""
         '
         'KryptonButton7
@@ -270,7 +270,7 @@ Partial Public Class Form1
         Me.KryptonButton7.TabIndex = 2
         Me.KryptonButton7.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton7, "Upravit upomínku")
-        Me.KryptonButton7.Values.Image = CType(resourceManager.GetObject("KryptonButton7.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton7.Values.Image = CType(resources.GetObject("KryptonButton7.Values.Image"), System.Drawing.Image)
         Me.KryptonButton7.Values.Text = ""
         '
         'KryptonLabel43
@@ -366,7 +366,7 @@ Partial Public Class Form1
         Me.KryptonButton5.TabIndex = 23
         Me.KryptonButton5.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton5, "Odstranit upomínku")
-        Me.KryptonButton5.Values.Image = CType(resourceManager.GetObject("KryptonButton5.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton5.Values.Image = CType(resources.GetObject("KryptonButton5.Values.Image"), System.Drawing.Image)
         Me.KryptonButton5.Values.Text = ""
         '
         'KryptonButton4
@@ -377,7 +377,7 @@ Partial Public Class Form1
         Me.KryptonButton4.TabIndex = 2
         Me.KryptonButton4.TabStop = False
         Me.ToolTip1.SetToolTip(Me.KryptonButton4, "Upravit upomínku")
-        Me.KryptonButton4.Values.Image = CType(resourceManager.GetObject("KryptonButton4.Values.Image"), System.Drawing.Image)
+        Me.KryptonButton4.Values.Image = CType(resources.GetObject("KryptonButton4.Values.Image"), System.Drawing.Image)
         Me.KryptonButton4.Values.Text = ""
         '
         'KryptonLabel42
@@ -450,7 +450,7 @@ Partial Public Class Form1
         'PictureBox9
         '
         Me.PictureBox9.BackColor = System.Drawing.Color.Transparent
-        Me.PictureBox9.Image = CType(resourceManager.GetObject("PictureBox9.Image"), System.Drawing.Image)
+        Me.PictureBox9.Image = CType(resources.GetObject("PictureBox9.Image"), System.Drawing.Image)
         Me.PictureBox9.Location = New System.Drawing.Point(647, 388)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(158, 256)
@@ -464,7 +464,7 @@ Partial Public Class Form1
         Me.XtraTabPage1.Controls.Add(Me.KryptonGroup13)
         Me.XtraTabPage1.Controls.Add(Me.KryptonLabel64)
         Me.XtraTabPage1.Controls.Add(Me.PictureBox7)
-        Me.XtraTabPage1.Image = CType(resourceManager.GetObject("XtraTabPage1.Image"), System.Drawing.Image)
+        Me.XtraTabPage1.Image = CType(resources.GetObject("XtraTabPage1.Image"), System.Drawing.Image)
         Me.XtraTabPage1.Name = "XtraTabPage1"
         Me.XtraTabPage1.Text = "Manažer upomínek"
         Me.XtraTabPage1.Size = New System.Drawing.Size(806, 647)

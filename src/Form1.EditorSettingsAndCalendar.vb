@@ -35,19 +35,19 @@ Partial Public Class Form1
         ' A missing key gives "-?-" and CDate throws on it. The Catch then gives the border the
         ' neutral colour, as for a future date.
         Try
-            Dim X As String = iniRemind.ReadString(KryptonLabel86.Text, "Date", "-?-")
+            Dim reminderDate As String = iniRemind.ReadString(KryptonLabel86.Text, "Date", "-?-")
 
             ' CDate parses with the current culture. A stored value carrying a time of day is
             ' never equal to today's date, so it falls into the later or earlier branch.
-            If CDate(X) = tbEditDate.CalendarTodayDate Then
+            If CDate(reminderDate) = tbEditDate.CalendarTodayDate Then
                 ' Due today sets red on Color1. Overdue sets red on Color2 instead, so the two
                 ' cases draw differently.
                 KryptonGroup17.StateCommon.Border.Color1 = Color.Red
                 KryptonGroup17.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(X) > tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) > tbEditDate.CalendarTodayDate Then
                 KryptonGroup17.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
                 KryptonGroup17.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(X) < tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) < tbEditDate.CalendarTodayDate Then
                 KryptonGroup17.StateCommon.Border.Color2 = Color.Red
                 KryptonGroup17.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
             End If
@@ -477,7 +477,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub lblkal1_1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblkal1_1.TextChanged
 
-        Dim existREs As String = ""
+        Dim remindersOfDay As String = ""
         Try
 
             ' The loop count comes from the store's sections but indexes TempListBox1, so both
@@ -487,12 +487,12 @@ Partial Public Class Form1
                 ' starting "20110115" matches selectedMonth "201101" and label "15.".
                 If TempListBox1.Items(i).ToString.Substring(0, 6) = selectedMonth And Int(TempListBox1.Items(i).ToString.Substring(6, 2)) = lblkal1_1.Text.Replace(".", "") Then
 
-                    If existREs = "" Then
+                    If remindersOfDay = "" Then
                         ' The first nine characters (the date prefix plus one more) are dropped,
                         ' leaving the reminder text to display.
-                        existREs = TempListBox1.Items(i).ToString.Remove(0, 9)
+                        remindersOfDay = TempListBox1.Items(i).ToString.Remove(0, 9)
                     Else
-                        existREs = existREs & vbCrLf & TempListBox1.Items(i).ToString.Remove(0, 9)
+                        remindersOfDay = remindersOfDay & vbCrLf & TempListBox1.Items(i).ToString.Remove(0, 9)
                     End If
                 End If
             Next
@@ -501,7 +501,7 @@ Partial Public Class Form1
         Finally
             ' This runs in Finally, so the label gets the collected text even when the loop
             ' stopped on an exception.
-            KryptonLabel107.Text = existREs
+            KryptonLabel107.Text = remindersOfDay
 
         End Try
     End Sub

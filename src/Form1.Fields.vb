@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' Reminders are stored per user, in a folder named after My.User.Name.
     ''' </summary>
     Dim iniRemind As workIni.IniReader = New workIni.IniReader(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\data.ini")
-    Dim actPokusůZkývá As Integer = 7
+    Dim actPokusůZbývá As Integer = 7
 
     Dim pcverze As String = "1.1"
     Dim oznaceniprogramu As String = "7111"

@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' Unlike the two web buttons, this one tells the user when no program is registered for mailto
     ''' links.
     ''' </summary>
-    Private Sub KryptonButton2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
+    Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
         Try
             Call Process.Start("mailto:author@author.example")
         Catch ex As Exception
@@ -134,17 +134,17 @@ Partial Public Class Form1
         Try
             ' The date is read again from the file because the label text carries the "Datum: "
             ' prefix and could not be parsed.
-            Dim driveInfoListDate As String = iniRemind.ReadString(KryptonLabel42.Text, "Date", "-?-")
+            Dim reminderDate As String = iniRemind.ReadString(KryptonLabel42.Text, "Date", "-?-")
             ' CDate parses with the current culture. The "-?-" default, or text it cannot read,
             ' throws, and the Catch then gives the card a plain border. Due today puts red in
             ' Color1, overdue puts red in Color2, and a future date leaves both at 188, 207, 231.
-            If CDate(driveInfoListDate) = tbEditDate.CalendarTodayDate Then
+            If CDate(reminderDate) = tbEditDate.CalendarTodayDate Then
                 KryptonGroup10.StateCommon.Border.Color1 = System.Drawing.Color.Red
                 KryptonGroup10.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) > tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) > tbEditDate.CalendarTodayDate Then
                 KryptonGroup10.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
                 KryptonGroup10.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) < tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) < tbEditDate.CalendarTodayDate Then
                 KryptonGroup10.StateCommon.Border.Color2 = System.Drawing.Color.Red
                 KryptonGroup10.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
             End If
@@ -183,14 +183,14 @@ Partial Public Class Form1
 
         ' Datum upomínky
         Try
-            Dim driveInfoListDate As String = iniRemind.ReadString(KryptonLabel43.Text, "Date", "-?-")
-            If CDate(driveInfoListDate) = tbEditDate.CalendarTodayDate Then
+            Dim reminderDate As String = iniRemind.ReadString(KryptonLabel43.Text, "Date", "-?-")
+            If CDate(reminderDate) = tbEditDate.CalendarTodayDate Then
                 KryptonGroup11.StateCommon.Border.Color1 = System.Drawing.Color.Red
                 KryptonGroup11.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) > tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) > tbEditDate.CalendarTodayDate Then
                 KryptonGroup11.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
                 KryptonGroup11.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) < tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) < tbEditDate.CalendarTodayDate Then
                 KryptonGroup11.StateCommon.Border.Color2 = System.Drawing.Color.Red
                 KryptonGroup11.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
             End If
@@ -229,14 +229,14 @@ Partial Public Class Form1
 
         ' Datum upomínky
         Try
-            Dim driveInfoListDate As String = iniRemind.ReadString(KryptonLabel50.Text, "Date", "-?-")
-            If CDate(driveInfoListDate) = tbEditDate.CalendarTodayDate Then
+            Dim reminderDate As String = iniRemind.ReadString(KryptonLabel50.Text, "Date", "-?-")
+            If CDate(reminderDate) = tbEditDate.CalendarTodayDate Then
                 KryptonGroup12.StateCommon.Border.Color1 = System.Drawing.Color.Red
                 KryptonGroup12.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) > tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) > tbEditDate.CalendarTodayDate Then
                 KryptonGroup12.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
                 KryptonGroup12.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) < tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) < tbEditDate.CalendarTodayDate Then
                 KryptonGroup12.StateCommon.Border.Color2 = System.Drawing.Color.Red
                 KryptonGroup12.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
             End If
@@ -275,14 +275,14 @@ Partial Public Class Form1
 
         ' Datum upomínky
         Try
-            Dim driveInfoListDate As String = iniRemind.ReadString(KryptonLabel62.Text, "Date", "-?-")
-            If CDate(driveInfoListDate) = tbEditDate.CalendarTodayDate Then
+            Dim reminderDate As String = iniRemind.ReadString(KryptonLabel62.Text, "Date", "-?-")
+            If CDate(reminderDate) = tbEditDate.CalendarTodayDate Then
                 KryptonGroup14.StateCommon.Border.Color1 = System.Drawing.Color.Red
                 KryptonGroup14.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) > tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) > tbEditDate.CalendarTodayDate Then
                 KryptonGroup14.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
                 KryptonGroup14.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) < tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) < tbEditDate.CalendarTodayDate Then
                 KryptonGroup14.StateCommon.Border.Color2 = System.Drawing.Color.Red
                 KryptonGroup14.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
             End If
@@ -321,14 +321,14 @@ Partial Public Class Form1
 
         ' Datum upomínky
         Try
-            Dim driveInfoListDate As String = iniRemind.ReadString(KryptonLabel71.Text, "Date", "-?-")
-            If CDate(driveInfoListDate) = tbEditDate.CalendarTodayDate Then
+            Dim reminderDate As String = iniRemind.ReadString(KryptonLabel71.Text, "Date", "-?-")
+            If CDate(reminderDate) = tbEditDate.CalendarTodayDate Then
                 KryptonGroup15.StateCommon.Border.Color1 = System.Drawing.Color.Red
                 KryptonGroup15.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) > tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) > tbEditDate.CalendarTodayDate Then
                 KryptonGroup15.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
                 KryptonGroup15.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) < tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) < tbEditDate.CalendarTodayDate Then
                 KryptonGroup15.StateCommon.Border.Color2 = System.Drawing.Color.Red
                 KryptonGroup15.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
             End If
@@ -367,14 +367,14 @@ Partial Public Class Form1
 
         ' Datum upomínky
         Try
-            Dim driveInfoListDate As String = iniRemind.ReadString(KryptonLabel79.Text, "Date", "-?-")
-            If CDate(driveInfoListDate) = tbEditDate.CalendarTodayDate Then
+            Dim reminderDate As String = iniRemind.ReadString(KryptonLabel79.Text, "Date", "-?-")
+            If CDate(reminderDate) = tbEditDate.CalendarTodayDate Then
                 KryptonGroup16.StateCommon.Border.Color1 = System.Drawing.Color.Red
                 KryptonGroup16.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) > tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) > tbEditDate.CalendarTodayDate Then
                 KryptonGroup16.StateCommon.Border.Color2 = Color.FromArgb(188, 207, 231)
                 KryptonGroup16.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
-            ElseIf CDate(driveInfoListDate) < tbEditDate.CalendarTodayDate Then
+            ElseIf CDate(reminderDate) < tbEditDate.CalendarTodayDate Then
                 KryptonGroup16.StateCommon.Border.Color2 = System.Drawing.Color.Red
                 KryptonGroup16.StateCommon.Border.Color1 = Color.FromArgb(188, 207, 231)
             End If

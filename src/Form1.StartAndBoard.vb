@@ -31,7 +31,7 @@ Partial Public Class Form1
                 End If
                 Try
                     day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
-                Catch ex7 As Exception
+                Catch ex As Exception
                     day = Nothing
                 End Try
                 If day.Month < 10 Then
@@ -68,7 +68,7 @@ Partial Public Class Form1
                 End If
                 Try
                     day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
-                Catch ex7 As Exception
+                Catch ex As Exception
                     day = Nothing
                 End Try
                 If day.Month < 10 Then
@@ -321,7 +321,7 @@ Partial Public Class Form1
         panSetZměny.StateCommon.Back.Color1 = PriorityColor(0)
         btnSetSave.Visible = False
         Me.Refresh()
-        zápsiJumplistu()
+        zápisJumplistu()
     End Sub
 
     Sub sestavení()
