@@ -4,7 +4,6 @@ Partial Public Class Form1
 
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-#Region "控件定义"
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
         '
@@ -851,7 +850,5 @@ Partial Public Class Form1
         Me.kal3_1.Size = New System.Drawing.Size(106, 92)
         Me.kal3_1.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
     End Sub
-
-#End Region
 
 End Class

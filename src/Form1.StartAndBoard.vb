@@ -30,7 +30,7 @@ Partial Public Class Form1
                     Exit Sub
                 End If
                 Try
-                    day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
+                    day = CDate(iniRemind.ReadString(iniRemind.GetSectionNames.Item(i), "Date", Nothing))
                 Catch ex As Exception
                     day = Nothing
                 End Try
@@ -67,7 +67,7 @@ Partial Public Class Form1
                     Exit Sub
                 End If
                 Try
-                    day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
+                    day = CDate(iniRemind.ReadString(iniRemind.GetSectionNames.Item(i), "Date", Nothing))
                 Catch ex As Exception
                     day = Nothing
                 End Try
@@ -256,7 +256,7 @@ Partial Public Class Form1
 
         Try
             ' A failure to create the per-user folder is ignored.
-            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & CStr(My.User.Name))
+            My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name)
         Catch ex As Exception
         End Try
         bgwActDateDown.RunWorkerAsync()
@@ -332,7 +332,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
             Try
-                day = CDate(iniRemind.ReadString(CStr(iniRemind.GetSectionNames.Item(i)), ("Date"), Nothing))
+                day = CDate(iniRemind.ReadString(iniRemind.GetSectionNames.Item(i), "Date", Nothing))
             Catch ex As Exception
                 day = Nothing
             End Try
@@ -358,9 +358,9 @@ Partial Public Class Form1
                 dt(1) = day.Day
             End If
         Next
-        KryptonLabel100.Text = 0 + stat(1)
-        KryptonLabel101.Text = 0 + stat(2)
-        KryptonLabel102.Text = 0 + stat(3)
+        KryptonLabel100.Text = CStr(stat(1))
+        KryptonLabel101.Text = CStr(stat(2))
+        KryptonLabel102.Text = CStr(stat(3))
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
